@@ -1,25 +1,5 @@
 Public Class MainWindowTests
 
-    ''' <summary>
-    ''' Runs the click while a timer closes the modal box it opens; returns that box's title.
-    ''' </summary>
-    Friend Shared Function CloseDialogOf(ByVal owner As Form, ByVal click As Action) As String
-        Dim title As String = Nothing
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Modal)
-                                   If box IsNot Nothing Then
-                                       timer.Stop()
-                                       title = box.Text
-                                       box.Close()
-                                   End If
-                               End Sub
-        timer.Start()
-        click()
-        timer.Dispose()
-        Return title
-    End Function
-
     <Fact>
     Public Sub MenuOpensEachScreenInsideTheMainWindow()
         Using f As New Form1
@@ -28,8 +8,8 @@ Public Class MainWindowTests
                 item.PerformClick()
             Next
             Assert.Equal({"Loan Amortization Schedule Pro", "Fannie Mae Loan Lookup", "Freddie Mac Loan Lookup", "Securization Search", "Search SEC"}, f.MdiChildren.Select(Function(c) c.Text).ToArray())
-            Assert.Equal("About Loan Ammortization Schedule Pro", CloseDialogOf(f, AddressOf f.AboutMenu.PerformClick))
-            Assert.Equal("About Loan Ammortization Schedule Pro", CloseDialogOf(f, AddressOf f.AboutBoxMenu.PerformClick))
+            Assert.Equal("About Loan Ammortization Schedule Pro", CloseDialogOf(AddressOf f.AboutMenu.PerformClick).Text)
+            Assert.Equal("About Loan Ammortization Schedule Pro", CloseDialogOf(AddressOf f.AboutBoxMenu.PerformClick).Text)
         End Using
     End Sub
 
