@@ -138,7 +138,7 @@ Public Class eBay
             trvResults.Nodes(i).Checked = Me.chkSelectAllCLAccounts.Checked
         Next i
     End Sub
-    Private Sub btnDeleteCLAccounts_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnDeleteCLAccounts_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRemove.Click
         Dim i As Integer = 0
         While i < trvResults.Nodes.Count
             If trvResults.Nodes(i).Checked Then

@@ -19,6 +19,13 @@ Friend Module FormTesting
         Return box
     End Function
 
+    ''' <summary>
+    ''' The text of a message box that CloseDialogOf returned (Mono's message box keeps it in msgbox_text).
+    ''' </summary>
+    Friend Function MessageOf(ByVal box As Form) As String
+        Return box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+    End Function
+
     Private sites As Net.HttpListener
 
     ''' <summary>
