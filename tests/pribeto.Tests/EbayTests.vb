@@ -20,13 +20,17 @@ Public Class EbayTests
         Return MessageOf(CloseDialogOf(AddressOf Find(Of Button)(f, "btnSearch").PerformClick))
     End Function
 
+    Private Shared Function PostIds(ByVal nodes As IEnumerable) As String()
+        Return nodes.Cast(Of TreeNode).Select(Function(n) n.Tag.ToString.Replace("http://wantitnow.ebay.com/post/", "")).ToArray()
+    End Function
+
     <Fact>
     Public Sub SearchFollowsEveryPageOfEachKeyword()
         Using f As New eBay
             f.Show()
             Assert.Equal("Finished Searching. Found 7 Want it now requests", SearchGuitarAndCamera(f))
             Dim nodes = Find(Of TreeView)(f, "trvResults").Nodes.Cast(Of TreeNode).ToArray()
-            Assert.Equal({"1001", "1002", "1003", "1004", "1005", "1006", "1007"}, nodes.Select(Function(n) n.Tag.ToString.Replace("http://wantitnow.ebay.com/post/", "")).ToArray())
+            Assert.Equal({"1001", "1002", "1003", "1004", "1005", "1006", "1007"}, PostIds(nodes))
             Assert.Equal("Wanted: vintage electric guitar", nodes(0).Text)
             Assert.Equal("Film camera for a student project", nodes(6).Text)
             Assert.All(nodes, Sub(n) Assert.True(n.Checked))
@@ -60,7 +64,7 @@ Public Class EbayTests
             tree.Nodes(2).Checked = True
             tree.Nodes(6).Checked = True
             Find(Of Button)(f, "btnRemove").PerformClick()
-            Assert.Equal({"1001", "1004", "1005", "1006"}, tree.Nodes.Cast(Of TreeNode).Select(Function(n) n.Tag.ToString.Substring(31)).ToArray())
+            Assert.Equal({"1001", "1004", "1005", "1006"}, PostIds(tree.Nodes))
         End Using
     End Sub
 
