@@ -19,7 +19,7 @@ Public Class Form2
             Exit Sub
         End If
         Try
-            wb.Navigate("http://www.secinfo.com/$/Search.asp?Find=" & key.Text.Trim)
+            wb.Navigate("http://www.secinfo.com/$/Search.asp?Find=" & Uri.EscapeDataString(key.Text.Trim))
             ' Waits here, pumping messages, until the page is fully loaded; DocumentCompleted can
             ' run inside this loop.
             Do While wb.ReadyState <> WebBrowserReadyState.Complete

@@ -6,12 +6,12 @@ Public Class Form3
     Dim index As Integer = 0
     Dim sindex As Integer
     ''' <summary>
-    ''' Holds 10001 entries, indexes 0 to 10000; index is the next free slot.
+    ''' Holds 10001 entries, indexes 0 to 10000, until save_Click grows it; index is the next free slot.
     ''' </summary>
     Dim infossec(10000) As secinfo
     Private Sub secsearch(ByVal cnnm As String, ByVal fname As String, ByVal statenm As String, ByVal countrynm As String, ByVal sicinf As String, ByVal mode As String)
         Try
-            wb.Navigate("http://www.sec.gov/cgi-bin/browse-edgar?company=" + cnnm + "&match=&CIK=&filenum=" + fname + "&State=" + statenm + "&Country=" + countrynm + "&SIC=" + sicinf + "&owner=" + mode + "&Find=Find+Companies&action=getcompany")
+            wb.Navigate("http://www.sec.gov/cgi-bin/browse-edgar?company=" + Uri.EscapeDataString(cnnm) + "&match=&CIK=&filenum=" + Uri.EscapeDataString(fname) + "&State=" + Uri.EscapeDataString(statenm) + "&Country=" + Uri.EscapeDataString(countrynm) + "&SIC=" + Uri.EscapeDataString(sicinf) + "&owner=" + mode + "&Find=Find+Companies&action=getcompany")
             ' Pumps messages until the page finishes loading, so the page can render while this
             ' method waits; the cross cursor marks the wait.
             While wb.ReadyState <> WebBrowserReadyState.Complete
@@ -31,6 +31,7 @@ Public Class Form3
 
     Private Sub save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles save.Click
         If cnm.Text.Trim() <> "" Or filenum.Text.Trim() <> "" Then
+            If index > UBound(infossec) Then ReDim Preserve infossec(index)
             infossec(index) = New secinfo(cnm.Text.Trim(), filenum.Text.Trim(), state.Text.Trim(), country.Text.Trim(), sic.Text.Trim(), modes)
             ' The list position of each entry equals its array index, because entries are only
             ' ever appended in the same order.

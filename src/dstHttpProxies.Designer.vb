@@ -70,7 +70,7 @@ Public Class dstHttpProxies
     Public Overrides Function Clone() As Global.System.Data.DataSet
         Dim cln As dstHttpProxies = CType(MyBase.Clone,dstHttpProxies)
         cln.InitVars
-        cln.SchemaSerializationMode = MyBase.SchemaSerializationMode
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
         Return cln
     End Function
     

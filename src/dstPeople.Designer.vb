@@ -70,7 +70,7 @@ Public Class dstPeople
     Public Overrides Function Clone() As Global.System.Data.DataSet
         Dim cln As dstPeople = CType(MyBase.Clone,dstPeople)
         cln.InitVars
-        cln.SchemaSerializationMode = MyBase.SchemaSerializationMode
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
         Return cln
     End Function
     

@@ -110,7 +110,7 @@ Public Class dstYahooAnswersUsers
     Public Overrides Function Clone() As Global.System.Data.DataSet
         Dim cln As dstYahooAnswersUsers = CType(MyBase.Clone,dstYahooAnswersUsers)
         cln.InitVars
-        cln.SchemaSerializationMode = MyBase.SchemaSerializationMode
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
         Return cln
     End Function
     

@@ -32,9 +32,10 @@ Public Class eBay
         End If
         Dim count As Integer
         count = 0
+        rf = 0
         Dim http As New MSXML2.XMLHTTP
-        ' Splitting on LF leaves a trailing CR on every line but the last; only the log lines
-        ' strip it.
+        ' Splitting on LF leaves a trailing CR on every line but the last; the log lines and the
+        ' query strip it.
         Dim keywords As String() = txtKeyword.Text.Split(ControlChars.Lf)
         Dim keyword As String
 
@@ -49,7 +50,7 @@ Public Class eBay
                 ' The request below is synchronous, so pumping messages here is what lets a Stop
                 ' click get through.
                 Application.DoEvents()
-                http.open("GET", "http://" + "wantitnow-search-desc.ebay.com/ws/search/WantItNowSearch?sofocus=bs&sbrftog=1&fwts=2&satitle=" + keyword + "&sacat=-1%26catref%3DC6&fts=2&sargn=-1%26saslc%3D2&fgtp=", False)
+                http.open("GET", "http://" + "wantitnow-search-desc.ebay.com/ws/search/WantItNowSearch?sofocus=bs&sbrftog=1&fwts=2&satitle=" + Uri.EscapeDataString(keyword.Replace(vbCr, "")) + "&sacat=-1%26catref%3DC6&fts=2&sargn=-1%26saslc%3D2&fgtp=", False)
                 http.send()
                 Dim res As String = http.responseText
                 Application.DoEvents()
@@ -173,13 +174,13 @@ Public Class eBay
             If n.Checked = True Then
 
                 Try
-                    ' The post is recorded before it is answered, and any insert failure is read
-                    ' as already answered. A post whose response fails below is still skipped on
-                    ' later runs.
-                    cmd.CommandText = "insert into EB_Listings values(?)"
+                    ' The post is only looked up here, and any lookup failure is read as already
+                    ' answered. It is recorded once its response is confirmed below, so a post whose
+                    ' response fails or is stopped is tried again on later runs.
+                    cmd.CommandText = "select count(*) from EB_Listings where Listing = ?"
                     cmd.Parameters.Clear()
                     cmd.Parameters.AddWithValue("@listing", n.Tag.ToString())
-                    cmd.ExecuteNonQuery()
+                    If cmd.ExecuteScalar() > 0 Then Throw New ConstraintException()
                 Catch
                     txtLog.Text += "-- Skipps " & n.Tag.ToString() & " because it has already been responded before" & vbCrLf
                     Continue For
@@ -190,6 +191,7 @@ Public Class eBay
                 ' button working.
                 While wb.ReadyState <> WebBrowserReadyState.Complete
                     Windows.Forms.Application.DoEvents()
+                    If Active = False Then GoTo FINISH
                 End While
                 Dim doc As HtmlDocument = wb.Document
                 Dim elems As HtmlElementCollection = doc.GetElementsByTagName("input")
@@ -224,7 +226,7 @@ Public Class eBay
                     End While
                     doc = wb.Document
                     respondBtn = doc.GetElementById("ItemId")
-                    respondBtn.SetAttribute("value", drpItemNumbers.Text)
+                    If respondBtn IsNot Nothing Then respondBtn.SetAttribute("value", drpItemNumbers.Text)
                     elems = doc.GetElementsByTagName("input")
                     respondBtn = Nothing
 
@@ -262,6 +264,9 @@ Public Class eBay
                         ' page.
                         If Not CBool(IIf(tr Is Nothing, True, tr.IndexOf("Congratulations,", 0, StringComparison.InvariantCultureIgnoreCase) <= 0)) Then
                             responded += 1
+                            ' The parameter still holds this post.
+                            cmd.CommandText = "insert into EB_Listings values(?)"
+                            cmd.ExecuteNonQuery()
                         Else
                             txtLog.Text += "-- Some Error while Responding " & n.Tag.ToString() & vbCrLf
                         End If

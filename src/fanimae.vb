@@ -31,9 +31,9 @@ Public Class fanimae
         wb2.Navigate("http://www.fanniemae.com/loanlookup/")
         tmrload.Enabled = True
 
-        ' Spins the message loop until tmrload ticks after 14000 ms, so wb2 keeps loading; the
-        ' page is taken as ready after that wait, without checking its load state.
-        While tmrload.Enabled
+        ' Spins the message loop until tmrload ticks after 14000 ms, so wb2 keeps loading, and
+        ' then on until the page has finished loading.
+        While tmrload.Enabled OrElse wb2.ReadyState <> WebBrowserReadyState.Complete
             Application.DoEvents()
         End While
 
@@ -81,7 +81,7 @@ Public Class fanimae
 
             Dim splitee() As String = txt.Split(" ")
 
-            Dim blah As String = splitee(3)
+            Dim blah As String = If(splitee.Length > 3, splitee(3), "")
 
             Dim blah2 As String = blah.Replace("src=", "")
 
@@ -110,7 +110,8 @@ Public Class fanimae
                 End While
 
             Catch ex As Exception
-
+                MsgBox(System.DateTime.Now & " ----> An error occured, captcha image not downloaded: " & ex.Message)
+                Exit Sub
             End Try
 
 
@@ -136,6 +137,8 @@ Public Class fanimae
                 Application.DoEvents()
             End While
 
+            ' The click loaded the answer page, so the document is read again.
+            hdoc = wb2.Document
             helem = hdoc.GetElementById("TheAnswer")
 
             wb.DocumentText = helem.InnerText
@@ -175,8 +178,9 @@ Public Class fanimae
 #Region "Button 2 functions..."
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If txtstrt.Text.Trim <> "" Then
-            ' The array has slots 0 to 1000, and index only grows. List items are added only here
-            ' and in the same order, so list position equals array index.
+            ' The array starts with slots 0 to 1000 and grows when full, and index only grows. List
+            ' items are added only here and in the same order, so list position equals array index.
+            If index > UBound(infofmae) Then ReDim Preserve infofmae(index)
             infofmae(index) = New frmainfo(txtstrt.Text.Trim, txtct.Text.Trim, txtstate.Text.Trim, txtzip.Text.Trim, txtunit.Text.Trim)
             lsthstr.Items.Add(infofmae(index).street)
             index = index + 1

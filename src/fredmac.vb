@@ -56,8 +56,11 @@ Public Class fredmac
             End If
         Next
 
-        ' Same two-stage wait as before, here for the page loaded by the submit click.
-        While wb2.ReadyState = WebBrowserReadyState.Complete
+        ' Same two-stage wait as before, here for the page loaded by the submit click; the first
+        ' stage gives up after 6000 ms, as when no Submit element was found or clicking it did not
+        ' navigate.
+        Dim waited As Stopwatch = Stopwatch.StartNew()
+        While wb2.ReadyState = WebBrowserReadyState.Complete AndAlso waited.ElapsedMilliseconds < 6000
             Me.Cursor = Cursors.Cross
             Application.DoEvents()
         End While
@@ -76,7 +79,8 @@ Public Class fredmac
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If txtfirst.Text.Trim <> "" Then
             ' Array slot and list position advance together, so list item i always maps to
-            ' infofmac(i).
+            ' infofmac(i); the array grows when full.
+            If index > UBound(infofmac) Then ReDim Preserve infofmac(index)
             infofmac(index) = New fmacinfo(txtfirst.Text.Trim, txtlast.Text.Trim, txthnum.Text.Trim, txtstreet.Text.Trim, txtcity.Text.Trim, txtstate.Text.Trim, txtzip.Text.Trim, txtsnum.Text.Trim)
 
             lsthstr.Items.Add(infofmac(index).firstname)
@@ -86,7 +90,7 @@ Public Class fredmac
 
     Dim sindex As Integer
     ''' <summary>
-    ''' Upper bound 1000 gives slots 0 to 1000, 1001 entries.
+    ''' Upper bound 1000 gives slots 0 to 1000, 1001 entries, until Button2_Click grows it.
     ''' </summary>
     Dim infofmac(1000) As fmacinfo
     Private Sub lsthstr_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lsthstr.SelectedIndexChanged

@@ -22,7 +22,7 @@ Public Class loantoolkit
 
     Private Sub payment_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtla.TextChanged, sm.TextChanged, txtnop.TextChanged, air.TextChanged
         If Val(txtla.Text) > 0 Then
-            If sm.Text.Length = 5 Then
+            If sm.Text Like "##/##" Then
                 If Val(txtnop.Text) > 0 Then
                     If Val(air.Text) > 0 Then
                         calculateresult()
@@ -49,8 +49,8 @@ Public Class loantoolkit
         ' Pmt returns a negative amount for a positive loan, hence the minus. The rate is a yearly
         ' percentage, so 12 gives 0.01 a month. The payment is rounded up to the cent.
         scheduled_payment = Round(-Pmt(anual_interest / 12 / 100, nop, loan_amount, 0, DueDate.EndOfPeriod), 2, RoundingDirection.Up)
-        ' The start month must be "mm/yy" with a slash and numeric parts; otherwise the split or
-        ' conversion throws.
+        ' payment_TextChanged calls this only for an "mm/yy" start month, so the split and
+        ' conversion succeed.
         nom = CType(d.Split("/")(0), Integer)
         noy = CType(d.Split("/")(1), Integer)
         ' The arrays hold 1001 entries, so more than 1001 payments raises an index-out-of-range
@@ -63,20 +63,20 @@ Public Class loantoolkit
                 beg_bal(i) = end_bal(i - 1)
             End If
             scheduled_pm(i) = scheduled_payment
-            ' In the last period the balance can be below the payment, so only the balance is
-            ' paid.
-            If scheduled_pm(i) <= beg_bal(i) Then
-                total_payment(i) = scheduled_pm(i)
-            Else
-                total_payment(i) = beg_bal(i)
-            End If
             ' Interest is floored to the cent each period, and so are the principal and running
             ' interest below.
             interest(i) = Round(beg_bal(i) * (anual_interest / 12 / 100), 2, RoundingDirection.Down)
+            ' In the last period the balance and its interest can be below the payment, so only
+            ' they are paid.
+            If scheduled_pm(i) <= beg_bal(i) + interest(i) Then
+                total_payment(i) = scheduled_pm(i)
+            Else
+                total_payment(i) = beg_bal(i) + interest(i)
+            End If
             principal(i) = Round(total_payment(i) - interest(i), 2, RoundingDirection.Down)
             ' The same test sets the end balance to exactly 0 rather than leaving a rounding
             ' remainder.
-            If scheduled_pm(i) <= beg_bal(i) Then
+            If scheduled_pm(i) <= beg_bal(i) + interest(i) Then
                 end_bal(i) = Round(beg_bal(i) - principal(i), 2, RoundingDirection.Down)
             Else
                 end_bal(i) = 0
@@ -125,8 +125,9 @@ Public Class loantoolkit
     End Function
 
     ''' <summary>
-    ''' Scales by 10^precision, takes the ceiling or floor, then scales back. Example: 2.341 up to 2
-    ''' places gives 234.1, then 235, then 2.35.
+    ''' Scales by 10^precision as a Decimal, so that a binary value just off a cent (1.1 is stored as
+    ''' 1.100000000000000088) is not moved a whole cent, takes the ceiling or floor, then scales
+    ''' back. Example: 2.341 up to 2 places gives 234.1, then 235, then 2.35.
     ''' </summary>
     Private Function Round(ByVal value As Double, ByVal precision As Int32, ByVal roundingDirection As RoundingDirection) As Double
         Dim roundingFunction As RoundingFunction
@@ -137,9 +138,9 @@ Public Class loantoolkit
             roundingFunction = AddressOf System.Math.Floor
         End If
 
-        value *= System.Math.Pow(10, precision)
+        value = CDec(value) * CDec(System.Math.Pow(10, precision))
         value = roundingFunction(value)
-        Return value * System.Math.Pow(10, -1 * precision)
+        Return value / System.Math.Pow(10, precision)
 
     End Function
     Public Sub exportresults()

@@ -32,5 +32,11 @@ Namespace Global.System.Data.OleDb
             command.CommandText = CommandText
             Return command.ExecuteNonQuery()
         End Function
+
+        Public Function ExecuteScalar() As Object
+            command.Connection = Connection.Sqlite
+            command.CommandText = CommandText
+            Return command.ExecuteScalar()
+        End Function
     End Class
 End Namespace

@@ -14,10 +14,14 @@ Public Class EbayTests
         File.Delete(database)
     End Sub
 
-    Private Shared Function SearchGuitarAndCamera(ByVal f As eBay) As String
+    Private Shared Function Search(ByVal f As eBay, ByVal keywords As String) As String
         UseSites()
-        Find(Of TextBox)(f, "txtKeyword").Text = "guitar" & vbCrLf & "camera"
+        Find(Of TextBox)(f, "txtKeyword").Text = keywords
         Return MessageOf(CloseDialogOf(AddressOf Find(Of Button)(f, "btnSearch").PerformClick))
+    End Function
+
+    Private Shared Function SearchGuitarAndCamera(ByVal f As eBay) As String
+        Return Search(f, "guitar" & vbCrLf & "camera")
     End Function
 
     Private Shared Function PostIds(ByVal nodes As IEnumerable) As String()
@@ -34,6 +38,9 @@ Public Class EbayTests
             Assert.Equal("Wanted: vintage electric guitar", nodes(0).Text)
             Assert.Equal("Film camera for a student project", nodes(6).Text)
             Assert.All(nodes, Sub(n) Assert.True(n.Checked))
+            Assert.Equal("Finished Searching. Found 1 Want it now requests", Search(f, "R&B"))
+            Assert.Equal("1011", PostIds(Find(Of TreeView)(f, "trvResults").Nodes).Last())
+            Assert.Equal("Finished Searching. Found 0 Want it now requests", Search(f, "violin"))
         End Using
     End Sub
 

@@ -4,7 +4,7 @@ Public Class LoanToolkitTests
 
     ''' <summary>
     ''' 1000 at 12% a year (1% a month) over 3 payments from 11/24: Pmt 340.0221 rounds up to 340.03;
-    ''' interest floors each month (10.00, 6.69, 3.36); the last payment is only the 336.63 balance.
+    ''' interest floors each month (10.00, 6.69, 3.36); the last payment is the 336.63 balance and its interest.
     ''' </summary>
     Private Shared Function OpenSchedule() As loantoolkit
         Dim f As New loantoolkit
@@ -26,7 +26,12 @@ Public Class LoanToolkitTests
             Assert.Equal(4, rows.Length)
             Assert.Equal({"01", "11/24", "1000", "340.03", "340.03", "330.03", "10", "669.97", "10"}, Cells(rows(1)))
             Assert.Equal({"02", "12/24", "669.97", "340.03", "340.03", "333.34", "6.69", "336.63", "16.69"}, Cells(rows(2)))
-            Assert.Equal({"03", "01/25", "336.63", "340.03", "336.63", "333.27", "3.36", "0", "20.05"}, Cells(rows(3)))
+            Assert.Equal({"03", "01/25", "336.63", "340.03", "339.99", "336.63", "3.36", "0", "20.05"}, Cells(rows(3)))
+            ' At 7% the first balance is 1000 - 331.40 = 668.60, which must not be floored a cent below.
+            f.air.Text = "7"
+            rows = f.tbpp.Lines.Where(Function(l) l.Trim <> "").ToArray()
+            Assert.Equal({"01", "11/24", "1000", "337.23", "337.23", "331.4", "5.83", "668.6", "5.83"}, Cells(rows(1)))
+            Assert.Equal({"03", "01/25", "335.27", "337.23", "337.22", "335.27", "1.95", "0", "11.68"}, Cells(rows(3)))
         End Using
     End Sub
 
@@ -38,7 +43,7 @@ Public Class LoanToolkitTests
     Public Sub RecalculatesOnlyWhenEveryFieldIsUsable()
         Using f = OpenSchedule()
             Dim plan = f.tbpp.Text
-            For Each change As Action In {Sub() f.sm.Text = "1/25", Sub() f.sm.Text = "01/2025", Sub() f.air.Text = "0", Sub() f.txtnop.Text = "x", Sub() f.txtla.Text = "-5"}
+            For Each change As Action In {Sub() f.sm.Text = "1/25", Sub() f.sm.Text = "01/2025", Sub() f.sm.Text = "01-25", Sub() f.sm.Text = "ab/cd", Sub() f.air.Text = "0", Sub() f.txtnop.Text = "x", Sub() f.txtla.Text = "-5"}
                 change()
                 f.txtnop.Text = "4"
                 Assert.Equal(plan, f.tbpp.Text)

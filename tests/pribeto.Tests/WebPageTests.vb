@@ -27,6 +27,10 @@ Public Class WebPageTests
             f.Button1.PerformClick()
             Assert.Contains("No companies were found", f.wb.DocumentText)
             Assert.Equal("Select a company", f.lblin.Text)
+            f.key.Text = "B&R"
+            f.Button1.PerformClick()
+            Assert.Contains("B&amp;R Holdings Inc (BRHL)", f.wb.DocumentText)
+            Assert.DoesNotContain("Blue River", f.wb.DocumentText)
         End Using
     End Sub
 
@@ -42,6 +46,11 @@ Public Class WebPageTests
             Assert.Contains("Ownership reports: only", f.wb.DocumentText)
             Assert.Contains("Blue River Semiconductor Inc", f.wb.DocumentText)
             Assert.DoesNotContain("Blue River Energy Corp", f.wb.DocumentText)
+            f.cnm.Text = "B&R"
+            f.state.SelectedIndex = -1
+            f.search.PerformClick()
+            Assert.Contains("B&amp;R Holdings Inc", f.wb.DocumentText)
+            Assert.DoesNotContain("Blue River", f.wb.DocumentText)
         End Using
     End Sub
 
