@@ -1,6 +1,5 @@
 Imports System.Windows.Forms
 Imports DevComponents.DotNetBar
-Imports mshtml
 
 Public Class Form2
 
@@ -11,9 +10,9 @@ Public Class Form2
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        don()
+        search()
     End Sub
-    Private Sub don()
+    Private Sub search()
         If key.Text.Trim = "" Then
             MsgBox("Enter a search term!")
             Exit Sub
@@ -35,17 +34,17 @@ Public Class Form2
     End Sub
 
     Private Sub wb_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles wb.DocumentCompleted
-        Dim bx As Boolean
+        Dim found As Boolean
         ' Checked first, so a page holding both texts asks for a company; if neither appears the
         ' tip keeps its last text.
-        bx = wb.DocumentText.Contains("based upon Ticker/Symbol")
+        found = wb.DocumentText.Contains("based upon Ticker/Symbol")
 
-        If bx = True Then
+        If found = True Then
 
             lblin.Text = "Select a company"
         Else
-            bx = wb.DocumentText.Contains("SEC Filings")
-            If bx = True Then
+            found = wb.DocumentText.Contains("SEC Filings")
+            If found = True Then
                 lblin.Text = "Select a document of a specific date"
             End If
         End If
@@ -53,8 +52,8 @@ Public Class Form2
 
 
     Private Sub lsthstr_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lsthstr.SelectedIndexChanged
-        ' Setting the textbox first makes don search the clicked term.
+        ' Setting the textbox first makes the search use the clicked term.
         key.Text = lsthstr.SelectedItem.ToString
-        don()
+        search()
     End Sub
 End Class
