@@ -46,7 +46,7 @@ Partial Class eBay
         Me.label3 = New System.Windows.Forms.Label()
         Me.btnStopFollowing = New System.Windows.Forms.Button()
         Me.btnRespond = New System.Windows.Forms.Button()
-        Me.chkSelectAllCLAccounts = New System.Windows.Forms.CheckBox()
+        Me.chkSelectAll = New System.Windows.Forms.CheckBox()
         Me.btnRemove = New System.Windows.Forms.Button()
         Me.dstPeopleBindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.panel2.SuspendLayout()
@@ -164,7 +164,7 @@ Partial Class eBay
         Me.tabSearchAndFollow.Controls.Add(Me.label3)
         Me.tabSearchAndFollow.Controls.Add(Me.btnStopFollowing)
         Me.tabSearchAndFollow.Controls.Add(Me.btnRespond)
-        Me.tabSearchAndFollow.Controls.Add(Me.chkSelectAllCLAccounts)
+        Me.tabSearchAndFollow.Controls.Add(Me.chkSelectAll)
         Me.tabSearchAndFollow.Controls.Add(Me.btnRemove)
         Me.tabSearchAndFollow.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tabSearchAndFollow.ImageIndex = 7
@@ -340,15 +340,15 @@ Partial Class eBay
         Me.btnRespond.UseVisualStyleBackColor = True
         Me.btnRespond.Visible = False
         '
-        'chkSelectAllCLAccounts
+        'chkSelectAll
         '
-        Me.chkSelectAllCLAccounts.AutoSize = True
-        Me.chkSelectAllCLAccounts.Location = New System.Drawing.Point(11, 269)
-        Me.chkSelectAllCLAccounts.Name = "chkSelectAllCLAccounts"
-        Me.chkSelectAllCLAccounts.Size = New System.Drawing.Size(71, 18)
-        Me.chkSelectAllCLAccounts.TabIndex = 12
-        Me.chkSelectAllCLAccounts.Text = "Select All"
-        Me.chkSelectAllCLAccounts.UseVisualStyleBackColor = True
+        Me.chkSelectAll.AutoSize = True
+        Me.chkSelectAll.Location = New System.Drawing.Point(11, 269)
+        Me.chkSelectAll.Name = "chkSelectAll"
+        Me.chkSelectAll.Size = New System.Drawing.Size(71, 18)
+        Me.chkSelectAll.TabIndex = 12
+        Me.chkSelectAll.Text = "Select All"
+        Me.chkSelectAll.UseVisualStyleBackColor = True
         '
         'btnRemove
         '
@@ -412,7 +412,7 @@ Partial Class eBay
     Private WithEvents trvResults As System.Windows.Forms.TreeView
     Private WithEvents btnStopFollowing As System.Windows.Forms.Button
     Private WithEvents btnRespond As System.Windows.Forms.Button
-    Private WithEvents chkSelectAllCLAccounts As System.Windows.Forms.CheckBox
+    Private WithEvents chkSelectAll As System.Windows.Forms.CheckBox
     Private WithEvents btnRemove As System.Windows.Forms.Button
     Private WithEvents wb As System.Windows.Forms.WebBrowser
     Private WithEvents btnStop As System.Windows.Forms.Button

@@ -9,7 +9,7 @@ Public Class eBay
     ''' Running total of results shown in the status label and final message; it is not reset
     ''' between keywords.
     ''' </summary>
-    Dim rf As Integer
+    Dim resultsFound As Integer
     Sub New()
         ' This call is required by the designer.
         InitializeComponent()
@@ -30,9 +30,7 @@ Public Class eBay
             MessageBox.Show("Please enter a keyword to search", "No Keyword", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             Return
         End If
-        Dim count As Integer
-        count = 0
-        rf = 0
+        resultsFound = 0
         Dim http As New MSXML2.XMLHTTP
         ' Splitting on LF leaves a trailing CR on every line but the last; the log lines and the
         ' query strip it.
@@ -77,9 +75,8 @@ Public Class eBay
                             nt.Checked = True
                             nt.ForeColor = Color.Green
                             trvResults.Nodes.Add(nt)
-                            count += 1
-                            rf = count
-                            stlbl.Text = "Results found: " & rf & "."
+                            resultsFound += 1
+                            stlbl.Text = "Results found: " & resultsFound & "."
                             start = res.IndexOf("http://" + "wantitnow.ebay.com/", endpos)
                         End While
                     Catch exc As Exception
@@ -110,9 +107,9 @@ Public Class eBay
             Exit For
         Next keyword
         If Not Active Then
-            MessageBox.Show("Stopped Searching. Found " & rf & " Want it now requests")
+            MessageBox.Show("Stopped Searching. Found " & resultsFound & " Want it now requests")
         Else
-            MessageBox.Show("Finished Searching. Found " & rf & " Want it now requests")
+            MessageBox.Show("Finished Searching. Found " & resultsFound & " Want it now requests")
         End If
 
         btnSearch.Enabled = True
@@ -134,12 +131,12 @@ Public Class eBay
         End Try
         Me.Cursor = Cursors.Default
     End Sub
-    Private Sub chkSelectAllCLAccounts_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkSelectAllCLAccounts.CheckedChanged
+    Private Sub chkSelectAll_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkSelectAll.CheckedChanged
         For i As Integer = 0 To trvResults.Nodes.Count - 1
-            trvResults.Nodes(i).Checked = Me.chkSelectAllCLAccounts.Checked
+            trvResults.Nodes(i).Checked = Me.chkSelectAll.Checked
         Next i
     End Sub
-    Private Sub btnDeleteCLAccounts_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRemove.Click
+    Private Sub btnRemove_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRemove.Click
         Dim i As Integer = 0
         While i < trvResults.Nodes.Count
             If trvResults.Nodes(i).Checked Then
@@ -156,11 +153,11 @@ Public Class eBay
             MessageBox.Show("Please login to your eBay Account")
             Return
         End If
-        If drpItemNumbers.Text.Trim = "" = True Then
+        If drpItemNumbers.Text.Trim = "" Then
             MessageBox.Show("Please enter the item number you have to send as response to selected want it now ads")
             Return
         End If
-        Dim tr As String = String.Empty
+        Dim pageHtml As String = String.Empty
         Dim responded As Integer = 0
         Dim cmd As New System.Data.OleDb.OleDbCommand
         cmd.Connection = GlobalConn
@@ -202,7 +199,7 @@ Public Class eBay
                         Exit For
                     End If
                 Next
-                If respondBtn Is Nothing = False Then
+                If respondBtn IsNot Nothing Then
                     respondBtn.InvokeMember("click")
                     ' After the click, ReadyState stays Complete until navigation starts. This
                     ' polls until it leaves Complete or the expected text shows, then the next
@@ -214,11 +211,10 @@ Public Class eBay
                         If Active = False Then GoTo FINISH
                         doc = wb.Document
                         elems = doc.All
-                        tr = ""
-                        tr = elems.Item(0).InnerHtml
+                        pageHtml = elems.Item(0).InnerHtml
                         ' A result of 0 or -1 from IndexOf counts as not found, and so does a null
                         ' body.
-                        If Not CBool(IIf(tr Is Nothing, True, tr.IndexOf("Enter the item number of an item that is already listed for sale on eBay", 0, StringComparison.InvariantCultureIgnoreCase) <= 0)) Then Exit While
+                        If Not CBool(IIf(pageHtml Is Nothing, True, pageHtml.IndexOf("Enter the item number of an item that is already listed for sale on eBay", 0, StringComparison.InvariantCultureIgnoreCase) <= 0)) Then Exit While
                     End While
                     While wb.ReadyState <> WebBrowserReadyState.Complete
                         Windows.Forms.Application.DoEvents()
@@ -241,16 +237,15 @@ Public Class eBay
                             button.InnerText = drpItemNumbers.Text
                         End If
                     Next
-                    If respondBtn Is Nothing = False Then
+                    If respondBtn IsNot Nothing Then
                         respondBtn.InvokeMember("click")
                         While wb.ReadyState = WebBrowserReadyState.Complete
                             Windows.Forms.Application.DoEvents()
                             If Active = False Then GoTo FINISH
                             doc = wb.Document
                             elems = doc.All
-                            tr = ""
-                            tr = elems.Item(0).InnerHtml
-                            If Not CBool(IIf(tr Is Nothing, True, tr.IndexOf("Congratulations,", 0, StringComparison.InvariantCultureIgnoreCase) <= 0)) Then Exit While
+                            pageHtml = elems.Item(0).InnerHtml
+                            If Not CBool(IIf(pageHtml Is Nothing, True, pageHtml.IndexOf("Congratulations,", 0, StringComparison.InvariantCultureIgnoreCase) <= 0)) Then Exit While
                         End While
                         While wb.ReadyState <> WebBrowserReadyState.Complete
                             Windows.Forms.Application.DoEvents()
@@ -258,11 +253,10 @@ Public Class eBay
                         End While
                         doc = wb.Document
                         elems = doc.All
-                        tr = ""
-                        tr = elems.Item(0).InnerHtml
+                        pageHtml = elems.Item(0).InnerHtml
                         ' A response is counted only when the confirmation text is on the final
                         ' page.
-                        If Not CBool(IIf(tr Is Nothing, True, tr.IndexOf("Congratulations,", 0, StringComparison.InvariantCultureIgnoreCase) <= 0)) Then
+                        If Not CBool(IIf(pageHtml Is Nothing, True, pageHtml.IndexOf("Congratulations,", 0, StringComparison.InvariantCultureIgnoreCase) <= 0)) Then
                             responded += 1
                             ' The parameter still holds this post.
                             cmd.CommandText = "insert into EB_Listings values(?)"

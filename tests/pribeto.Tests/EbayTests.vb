@@ -63,7 +63,7 @@ Public Class EbayTests
             f.Show()
             SearchGuitarAndCamera(f)
             Dim tree = Find(Of TreeView)(f, "trvResults")
-            Dim selectAll = Find(Of CheckBox)(f, "chkSelectAllCLAccounts")
+            Dim selectAll = Find(Of CheckBox)(f, "chkSelectAll")
             selectAll.Checked = True
             selectAll.Checked = False
             Assert.All(tree.Nodes.Cast(Of TreeNode), Sub(n) Assert.False(n.Checked))
