@@ -11,7 +11,6 @@ Public Class fanimae
     Private hdoc As HtmlDocument
     Private helem As HtmlElement
     Dim index As Integer = 0
-    Dim sindex As Integer
     Dim infofmae(1000) As frmainfo
 
     Public WithEvents wc As New WebClient
@@ -25,7 +24,7 @@ Public Class fanimae
 
 #Region "Form Load and File Menu stuffs..."
 
-    Private Overloads Sub search(ByVal strt As String, ByVal ct As String, ByVal stt As String, ByVal zcode As String, ByVal unt As String)
+    Private Sub search(ByVal strt As String, ByVal ct As String, ByVal stt As String, ByVal zcode As String, ByVal unt As String)
 
         'navigate to Fannie Mae site...
         wb2.Navigate("http://www.fanniemae.com/loanlookup/")
@@ -60,7 +59,6 @@ Public Class fanimae
         helem = hdoc.GetElementById("confirm")
         helem.SetAttribute("checked", "true")
 
-        helem = Nothing
         helem = hdoc.GetElementById("recaptcha_image")
 
         If helem = Nothing Then
@@ -79,17 +77,17 @@ Public Class fanimae
 
             Dim srcurl As String = txt.Substring(srcstart, srcstop - srcstart)
 
-            Dim splitee() As String = txt.Split(" ")
+            Dim words() As String = txt.Split(" ")
 
-            Dim blah As String = If(splitee.Length > 3, splitee(3), "")
+            Dim srcWord As String = If(words.Length > 3, words(3), "")
 
-            Dim blah2 As String = blah.Replace("src=", "")
+            Dim quotedSrc As String = srcWord.Replace("src=", "")
 
-            Dim blah3 As String = blah2.Replace(Chr(34), "")
+            Dim unquotedSrc As String = quotedSrc.Replace(Chr(34), "")
 
             Debug.WriteLine(srcurl)
-            Debug.WriteLine(blah)
-            Debug.WriteLine(blah3)
+            Debug.WriteLine(srcWord)
+            Debug.WriteLine(unquotedSrc)
 
             ' Deleting first means a failed download leaves no earlier image to be shown.
             If System.IO.File.Exists("image.jpg") Then
