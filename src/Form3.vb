@@ -2,16 +2,15 @@ Public Class Form3
     ''' <summary>
     ''' modes holds "include", "exclude" or "only" and is sent as the owner parameter.
     ''' </summary>
-    Dim comname, filename, statestr, countrystr, sicstr, modes As String
+    Dim modes As String
     Dim index As Integer = 0
-    Dim sindex As Integer
     ''' <summary>
     ''' Holds 10001 entries, indexes 0 to 10000, until save_Click grows it; index is the next free slot.
     ''' </summary>
     Dim infossec(10000) As secinfo
-    Private Sub secsearch(ByVal cnnm As String, ByVal fname As String, ByVal statenm As String, ByVal countrynm As String, ByVal sicinf As String, ByVal mode As String)
+    Private Sub secsearch(ByVal cnnm As String, ByVal filenumber As String, ByVal statenm As String, ByVal countrynm As String, ByVal sicinf As String, ByVal mode As String)
         Try
-            wb.Navigate("http://www.sec.gov/cgi-bin/browse-edgar?company=" + Uri.EscapeDataString(cnnm) + "&match=&CIK=&filenum=" + Uri.EscapeDataString(fname) + "&State=" + Uri.EscapeDataString(statenm) + "&Country=" + Uri.EscapeDataString(countrynm) + "&SIC=" + Uri.EscapeDataString(sicinf) + "&owner=" + mode + "&Find=Find+Companies&action=getcompany")
+            wb.Navigate("http://www.sec.gov/cgi-bin/browse-edgar?company=" + Uri.EscapeDataString(cnnm) + "&match=&CIK=&filenum=" + Uri.EscapeDataString(filenumber) + "&State=" + Uri.EscapeDataString(statenm) + "&Country=" + Uri.EscapeDataString(countrynm) + "&SIC=" + Uri.EscapeDataString(sicinf) + "&owner=" + mode + "&Find=Find+Companies&action=getcompany")
             ' Pumps messages until the page finishes loading, so the page can render while this
             ' method waits; the cross cursor marks the wait.
             While wb.ReadyState <> WebBrowserReadyState.Complete
@@ -43,7 +42,7 @@ Public Class Form3
     Private Sub lsthstr_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lsthstr.SelectedIndexChanged
         Dim n As Integer = lsthstr.SelectedIndex
         cnm.Text = infossec(n).comname
-        filenum.Text = infossec(n).filename
+        filenum.Text = infossec(n).filenum
         country.Text = infossec(n).countrystr
         state.Text = infossec(n).statestr
         sic.Text = infossec(n).sicstr

@@ -88,7 +88,6 @@ Public Class fredmac
         End If
     End Sub
 
-    Dim sindex As Integer
     ''' <summary>
     ''' Upper bound 1000 gives slots 0 to 1000, 1001 entries, until Button2_Click grows it.
     ''' </summary>

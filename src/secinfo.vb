@@ -2,11 +2,11 @@
 ''' Holds one SEC company search; the constructor stores each argument as given, unchecked.
 ''' </summary>
 Public Class secinfo
-    Public comname, filename, statestr, countrystr, sicstr, modes As String
+    Public comname, filenum, statestr, countrystr, sicstr, modes As String
 
     Public Sub New(ByVal cnm As String, ByVal fnm As String, ByVal stt As String, ByVal cntry As String, ByVal sc As String, ByVal md As String)
         comname = cnm
-        filename = fnm
+        filenum = fnm
         statestr = stt
         countrystr = cntry
         sicstr = sc
