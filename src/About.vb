@@ -5,24 +5,24 @@ Public Class About
     ''' this address in step with the label text.
     ''' </summary>
     Private Sub LinkLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel1.Click
-        Dim url = New Process
-        url.StartInfo.FileName = "http://www.first-partner.example"
-        url.Start()
+        Dim browser = New Process
+        browser.StartInfo.FileName = "http://www.first-partner.example"
+        browser.Start()
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
     End Sub
 
     Private Sub LinkLabel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel2.Click
-        Dim url = New Process
-        url.StartInfo.FileName = "http://www.second-partner.example"
-        url.Start()
+        Dim browser = New Process
+        browser.StartInfo.FileName = "http://www.second-partner.example"
+        browser.Start()
     End Sub
 
     Private Sub LinkLabel3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel3.Click
-        Dim url = New Process
-        url.StartInfo.FileName = "http://www.third-partner.example"
-        url.Start()
+        Dim browser = New Process
+        browser.StartInfo.FileName = "http://www.third-partner.example"
+        browser.Start()
     End Sub
 
 End Class

@@ -30,8 +30,7 @@ Public NotInheritable Class AboutBox1
     End Sub
 
     Private Sub LinkLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel1.Click
-        Dim url = New Process
-        url = Process.Start("www.vendor-home.example")
+        Process.Start("www.vendor-home.example")
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked

@@ -45,7 +45,6 @@ Public Class loantoolkit
         Dim nom As Integer 'numb. of month
         Dim noy As Integer 'numb. of year
         d = sm.Text
-        d = sm.Text
         ' Pmt returns a negative amount for a positive loan, hence the minus. The rate is a yearly
         ' percentage, so 12 gives 0.01 a month. The payment is rounded up to the cent.
         scheduled_payment = Round(-Pmt(anual_interest / 12 / 100, nop, loan_amount, 0, DueDate.EndOfPeriod), 2, RoundingDirection.Up)
